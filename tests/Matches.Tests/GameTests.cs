@@ -36,8 +36,9 @@ namespace Matches.Tests
                     }
                     else if (events[i].Groups[2].Success)
                     {
-                        Assert.InRange(int.Parse(events[i].Groups[2].Value), 1, 3);
-                        left -= int.Parse(events[i].Groups[2].Value);
+                        var taken = int.Parse(events[i].Groups[2].Value);
+                        Assert.InRange(taken, 1, 3);
+                        left -= taken;
                         computerTookLast = true;
                     }
                 }
