@@ -7,9 +7,9 @@ Public Class matches
     ''' Index 0 is never used. Slots 1 and 2 hold the first number, 3 the operator, 4 and 5 the
     ''' second number, and 6 and 7 the result.
     ''' </summary>
-    Dim arr1 As String()
+    Dim symbols As String()
     Public Sub New()
-        ReDim arr1(7)
+        ReDim symbols(7)
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
@@ -22,7 +22,7 @@ Public Class matches
         For i = 1 To 7
             ' The box names are built as "textbox" & i, so renaming TextBox1 to TextBox7 breaks
             ' this lookup.
-            arr1(i) = Me.Controls.Item("textbox" & i).Text
+            symbols(i) = Me.Controls.Item("textbox" & i).Text
 
         Next
         ' First pass. Each change here adds a stick to one symbol (3 to 9, 5 to 6 or 9, 6 to 8, 9
@@ -30,76 +30,76 @@ Public Class matches
         ' number of sticks stays the same.
         For i = 1 To 7
 
-            If arr1(i) = "3" Then
-                holder = arr1(i)
-                arr1(i) = "9"
+            If symbols(i) = "3" Then
+                holder = symbols(i)
+                symbols(i) = "9"
                 flag = checkeq(i)
                 If flag Then
                     Exit For
                 Else
                     ' Undoing each trial makes the next one start from the typed equation. On
-                    ' success the changed values stay in arr1 for display.
-                    arr1(i) = holder
+                    ' success the changed values stay in symbols for display.
+                    symbols(i) = holder
                 End If
-            ElseIf arr1(i) = "5" Then
-                holder = arr1(i)
-                arr1(i) = "6"
+            ElseIf symbols(i) = "5" Then
+                holder = symbols(i)
+                symbols(i) = "6"
                 flag = checkeq(i)
                 If flag Then
                     Exit For
                 Else
-                    arr1(i) = holder
+                    symbols(i) = holder
                 End If
-                holder = arr1(i)
-                arr1(i) = "9"
+                holder = symbols(i)
+                symbols(i) = "9"
                 flag = checkeq(i)
                 If flag Then
                     Exit For
                 Else
-                    arr1(i) = holder
+                    symbols(i) = holder
                 End If
-            ElseIf arr1(i) = "6" Then
-                holder = arr1(i)
-                arr1(i) = "8"
+            ElseIf symbols(i) = "6" Then
+                holder = symbols(i)
+                symbols(i) = "8"
                 flag = checkeq(i)
                 If flag Then
                     Exit For
                 Else
-                    arr1(i) = holder
+                    symbols(i) = holder
                 End If
-            ElseIf arr1(i) = "9" Then
-                holder = arr1(i)
-                arr1(i) = "8"
+            ElseIf symbols(i) = "9" Then
+                holder = symbols(i)
+                symbols(i) = "8"
                 flag = checkeq(i)
                 If flag Then
                     Exit For
                 Else
-                    arr1(i) = holder
+                    symbols(i) = holder
                 End If
-            ElseIf arr1(i) = "-" Then
-                holder = arr1(i)
-                arr1(i) = "+"
+            ElseIf symbols(i) = "-" Then
+                holder = symbols(i)
+                symbols(i) = "+"
                 flag = checkeq(i)
                 If flag Then
                     Exit For
                 Else
-                    arr1(i) = holder
+                    symbols(i) = holder
                 End If
-            ElseIf arr1(i) = "0" Then
-                holder = arr1(i)
-                arr1(i) = "8"
+            ElseIf symbols(i) = "0" Then
+                holder = symbols(i)
+                symbols(i) = "8"
                 flag = checkeq(i)
                 If flag Then
                     Exit For
                 Else
-                    arr1(i) = holder
+                    symbols(i) = holder
                 End If
             End If
 
         Next
         If flag Then
             For i = 1 To 7
-                Me.Controls.Item("a" & i).Text = arr1(i)
+                Me.Controls.Item("a" & i).Text = symbols(i)
 
             Next
         Else
@@ -107,54 +107,54 @@ Public Class matches
             ' one symbol, so 0, 6 and 9 turn into each other and 3 and 5 swap, with no other box
             ' touched.
             For i = 1 To 7
-                If arr1(i) = "0" Or arr1(i) = "9" Or arr1(i) = "6" Then
-                    holder = arr1(i)
-                    arr1(i) = "9"
+                If symbols(i) = "0" Or symbols(i) = "9" Or symbols(i) = "6" Then
+                    holder = symbols(i)
+                    symbols(i) = "9"
                     flag = check()
                     If flag Then
                         Exit For
                     Else
-                        arr1(i) = holder
+                        symbols(i) = holder
                     End If
-                    holder = arr1(i)
-                    arr1(i) = "6"
+                    holder = symbols(i)
+                    symbols(i) = "6"
                     flag = check()
                     If flag Then
                         Exit For
                     Else
-                        arr1(i) = holder
+                        symbols(i) = holder
                     End If
-                    holder = arr1(i)
-                    arr1(i) = "0"
+                    holder = symbols(i)
+                    symbols(i) = "0"
                     flag = check()
                     If flag Then
                         Exit For
                     Else
-                        arr1(i) = holder
+                        symbols(i) = holder
                     End If
                 End If
-                If arr1(i) = "5" Or arr1(i) = "3" Then
-                    holder = arr1(i)
-                    arr1(i) = "3"
+                If symbols(i) = "5" Or symbols(i) = "3" Then
+                    holder = symbols(i)
+                    symbols(i) = "3"
                     flag = check()
                     If flag Then
                         Exit For
                     Else
-                        arr1(i) = holder
+                        symbols(i) = holder
                     End If
-                    holder = arr1(i)
-                    arr1(i) = "5"
+                    holder = symbols(i)
+                    symbols(i) = "5"
                     flag = check()
                     If flag Then
                         Exit For
                     Else
-                        arr1(i) = holder
+                        symbols(i) = holder
                     End If
                 End If
             Next
             If flag Then
                 For i = 1 To 7
-                    Me.Controls.Item("a" & i).Text = arr1(i)
+                    Me.Controls.Item("a" & i).Text = symbols(i)
 
                 Next
             Else
@@ -167,69 +167,69 @@ Public Class matches
     ''' <summary>
     ''' Takes a stick from any box except index (9 to 3 or 5, 6 to 5, 8 to 6, 9 or 0, + to -).
     ''' Skipping index stops one box from both giving and taking the stick. On True both changes are
-    ''' left in arr1. On False every box it touched is restored.
+    ''' left in symbols. On False every box it touched is restored.
     ''' </summary>
     Function checkeq(ByVal index As Integer)
         Dim flag As Boolean = False
         Dim holder As String
         For i = 1 To 7
-            If i <> index And arr1(i) = "9" Then
-                holder = arr1(i)
-                arr1(i) = "3"
+            If i <> index And symbols(i) = "9" Then
+                holder = symbols(i)
+                symbols(i) = "3"
                 flag = check()
                 If flag Then
                     Return True
                 End If
-                arr1(i) = holder
-                holder = arr1(i)
-                arr1(i) = "5"
+                symbols(i) = holder
+                holder = symbols(i)
+                symbols(i) = "5"
                 flag = check()
                 If flag Then
                     Return True
                 End If
-                arr1(i) = holder
+                symbols(i) = holder
 
             End If
-            If i <> index And arr1(i) = "6" Then
-                holder = arr1(i)
-                arr1(i) = "5"
+            If i <> index And symbols(i) = "6" Then
+                holder = symbols(i)
+                symbols(i) = "5"
                 flag = check()
                 If flag Then
                     Return True
                 End If
-                arr1(i) = holder
+                symbols(i) = holder
             End If
-            If i <> index And arr1(i) = "8" Then
-                holder = arr1(i)
-                arr1(i) = "6"
+            If i <> index And symbols(i) = "8" Then
+                holder = symbols(i)
+                symbols(i) = "6"
                 flag = check()
                 If flag Then
                     Return True
                 End If
-                arr1(i) = holder
-                holder = arr1(i)
-                arr1(i) = "9"
+                symbols(i) = holder
+                holder = symbols(i)
+                symbols(i) = "9"
                 flag = check()
                 If flag Then
                     Return True
                 End If
-                arr1(i) = holder
-                holder = arr1(i)
-                arr1(i) = "0"
+                symbols(i) = holder
+                holder = symbols(i)
+                symbols(i) = "0"
                 flag = check()
                 If flag Then
                     Return True
                 End If
-                arr1(i) = holder
+                symbols(i) = holder
             End If
-            If i <> index And arr1(i) = "+" Then
-                holder = arr1(i)
-                arr1(i) = "-"
+            If i <> index And symbols(i) = "+" Then
+                holder = symbols(i)
+                symbols(i) = "-"
                 flag = check()
                 If flag Then
                     Return True
                 Else
-                    arr1(i) = holder
+                    symbols(i) = holder
                 End If
             End If
         Next
@@ -241,12 +241,12 @@ Public Class matches
     ''' Val("12") + Val("34") = Val("46"), which is True.
     ''' </summary>
     Public Function check() As Boolean
-        If arr1(3) = "+" Then
-            If Val(arr1(1) + arr1(2)) + Val(arr1(4) + arr1(5)) = Val(arr1(6) + arr1(7)) Then
+        If symbols(3) = "+" Then
+            If Val(symbols(1) + symbols(2)) + Val(symbols(4) + symbols(5)) = Val(symbols(6) + symbols(7)) Then
                 Return True
             End If
-        ElseIf arr1(3) = "-" Then
-            If Val(arr1(1) + arr1(2)) - Val(arr1(4) + arr1(5)) = Val(arr1(6) + arr1(7)) Then
+        ElseIf symbols(3) = "-" Then
+            If Val(symbols(1) + symbols(2)) - Val(symbols(4) + symbols(5)) = Val(symbols(6) + symbols(7)) Then
                 Return True
             End If
         Else
