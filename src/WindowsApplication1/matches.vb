@@ -17,7 +17,7 @@ Public Class matches
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim flag As Boolean = False
+        Dim solved As Boolean = False
         Dim holder As String
         For i = 1 To 7
             ' The box names are built as "textbox" & i, so renaming TextBox1 to TextBox7 breaks
@@ -33,8 +33,8 @@ Public Class matches
             If symbols(i) = "3" Then
                 holder = symbols(i)
                 symbols(i) = "9"
-                flag = checkeq(i)
-                If flag Then
+                solved = checkeq(i)
+                If solved Then
                     Exit For
                 Else
                     ' Undoing each trial makes the next one start from the typed equation. On
@@ -44,16 +44,16 @@ Public Class matches
             ElseIf symbols(i) = "5" Then
                 holder = symbols(i)
                 symbols(i) = "6"
-                flag = checkeq(i)
-                If flag Then
+                solved = checkeq(i)
+                If solved Then
                     Exit For
                 Else
                     symbols(i) = holder
                 End If
                 holder = symbols(i)
                 symbols(i) = "9"
-                flag = checkeq(i)
-                If flag Then
+                solved = checkeq(i)
+                If solved Then
                     Exit For
                 Else
                     symbols(i) = holder
@@ -61,8 +61,8 @@ Public Class matches
             ElseIf symbols(i) = "6" Then
                 holder = symbols(i)
                 symbols(i) = "8"
-                flag = checkeq(i)
-                If flag Then
+                solved = checkeq(i)
+                If solved Then
                     Exit For
                 Else
                     symbols(i) = holder
@@ -70,8 +70,8 @@ Public Class matches
             ElseIf symbols(i) = "9" Then
                 holder = symbols(i)
                 symbols(i) = "8"
-                flag = checkeq(i)
-                If flag Then
+                solved = checkeq(i)
+                If solved Then
                     Exit For
                 Else
                     symbols(i) = holder
@@ -79,8 +79,8 @@ Public Class matches
             ElseIf symbols(i) = "-" Then
                 holder = symbols(i)
                 symbols(i) = "+"
-                flag = checkeq(i)
-                If flag Then
+                solved = checkeq(i)
+                If solved Then
                     Exit For
                 Else
                     symbols(i) = holder
@@ -88,8 +88,8 @@ Public Class matches
             ElseIf symbols(i) = "0" Then
                 holder = symbols(i)
                 symbols(i) = "8"
-                flag = checkeq(i)
-                If flag Then
+                solved = checkeq(i)
+                If solved Then
                     Exit For
                 Else
                     symbols(i) = holder
@@ -97,7 +97,7 @@ Public Class matches
             End If
 
         Next
-        If flag Then
+        If solved Then
             For i = 1 To 7
                 Me.Controls.Item("a" & i).Text = symbols(i)
 
@@ -110,24 +110,24 @@ Public Class matches
                 If symbols(i) = "0" Or symbols(i) = "9" Or symbols(i) = "6" Then
                     holder = symbols(i)
                     symbols(i) = "9"
-                    flag = check()
-                    If flag Then
+                    solved = check()
+                    If solved Then
                         Exit For
                     Else
                         symbols(i) = holder
                     End If
                     holder = symbols(i)
                     symbols(i) = "6"
-                    flag = check()
-                    If flag Then
+                    solved = check()
+                    If solved Then
                         Exit For
                     Else
                         symbols(i) = holder
                     End If
                     holder = symbols(i)
                     symbols(i) = "0"
-                    flag = check()
-                    If flag Then
+                    solved = check()
+                    If solved Then
                         Exit For
                     Else
                         symbols(i) = holder
@@ -136,23 +136,23 @@ Public Class matches
                 If symbols(i) = "5" Or symbols(i) = "3" Then
                     holder = symbols(i)
                     symbols(i) = "3"
-                    flag = check()
-                    If flag Then
+                    solved = check()
+                    If solved Then
                         Exit For
                     Else
                         symbols(i) = holder
                     End If
                     holder = symbols(i)
                     symbols(i) = "5"
-                    flag = check()
-                    If flag Then
+                    solved = check()
+                    If solved Then
                         Exit For
                     Else
                         symbols(i) = holder
                     End If
                 End If
             Next
-            If flag Then
+            If solved Then
                 For i = 1 To 7
                     Me.Controls.Item("a" & i).Text = symbols(i)
 
@@ -170,21 +170,21 @@ Public Class matches
     ''' left in symbols. On False every box it touched is restored.
     ''' </summary>
     Function checkeq(ByVal index As Integer)
-        Dim flag As Boolean = False
+        Dim solved As Boolean = False
         Dim holder As String
         For i = 1 To 7
             If i <> index And symbols(i) = "9" Then
                 holder = symbols(i)
                 symbols(i) = "3"
-                flag = check()
-                If flag Then
+                solved = check()
+                If solved Then
                     Return True
                 End If
                 symbols(i) = holder
                 holder = symbols(i)
                 symbols(i) = "5"
-                flag = check()
-                If flag Then
+                solved = check()
+                If solved Then
                     Return True
                 End If
                 symbols(i) = holder
@@ -193,8 +193,8 @@ Public Class matches
             If i <> index And symbols(i) = "6" Then
                 holder = symbols(i)
                 symbols(i) = "5"
-                flag = check()
-                If flag Then
+                solved = check()
+                If solved Then
                     Return True
                 End If
                 symbols(i) = holder
@@ -202,22 +202,22 @@ Public Class matches
             If i <> index And symbols(i) = "8" Then
                 holder = symbols(i)
                 symbols(i) = "6"
-                flag = check()
-                If flag Then
+                solved = check()
+                If solved Then
                     Return True
                 End If
                 symbols(i) = holder
                 holder = symbols(i)
                 symbols(i) = "9"
-                flag = check()
-                If flag Then
+                solved = check()
+                If solved Then
                     Return True
                 End If
                 symbols(i) = holder
                 holder = symbols(i)
                 symbols(i) = "0"
-                flag = check()
-                If flag Then
+                solved = check()
+                If solved Then
                     Return True
                 End If
                 symbols(i) = holder
@@ -225,8 +225,8 @@ Public Class matches
             If i <> index And symbols(i) = "+" Then
                 holder = symbols(i)
                 symbols(i) = "-"
-                flag = check()
-                If flag Then
+                solved = check()
+                If solved Then
                     Return True
                 Else
                     symbols(i) = holder
