@@ -169,7 +169,7 @@ Public Class matches
     ''' Skipping index stops one box from both giving and taking the stick. On True both changes are
     ''' left in symbols. On False every box it touched is restored.
     ''' </summary>
-    Function checkeq(ByVal index As Integer)
+    Function checkeq(ByVal index As Integer) As Boolean
         Dim solved As Boolean = False
         Dim holder As String
         For i = 1 To 7
