@@ -1,13 +1,7 @@
 using System;
 
-using 
-PABCSystem;
-using 
-
-
-PABCExtensions;
-
-
+using PABCSystem;
+using PABCExtensions;
 
 namespace Matches
 {
@@ -48,12 +42,12 @@ namespace Matches
                     bool validInput;
                     do
                     {
-                        PABCSystem.PABCSystem.Write(new object[] {"Ваш ход. На столе ", Count, " спичек. "});
+                        PABCSystem.PABCSystem.Write("Ваш ход. На столе ", Count, " спичек. ");
                         PABCSystem.PABCSystem.Write("Сколько спичек Вы берете? ");
                         PABCSystem.PABCSystem.Read(ref Num);
                         PABCSystem.PABCSystem.Readln();
                         validInput = Num >= 1 && Num <= 3 && Num <= Count;
-                        if (!(validInput)) PABCSystem.PABCSystem.Writeln("Неверно! Повторите ввод!");
+                        if (!validInput) PABCSystem.PABCSystem.Writeln("Неверно! Повторите ввод!");
                     } while (!validInput);
                     
                     
@@ -62,14 +56,14 @@ namespace Matches
                     Num = PABCSystem.PABCSystem.Random(1, 3);
                     if (Num > Count) 
                         Num = Count;
-                    PABCSystem.PABCSystem.Writeln(new object[] {"Мой ход. Я взял ", Num, " спичек"});
+                    PABCSystem.PABCSystem.Writeln("Мой ход. Я взял ", Num, " спичек");
                 }
                 Count -= Num;
                 if (Player == 1) 
                     Player = 2;
                 else
                     Player = 1;
-            } while (!(Count == 0));
+            } while (Count != 0);
             if (Player == 1) 
                 PABCSystem.PABCSystem.Writeln("Вы победили!");
             else
